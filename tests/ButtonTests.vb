@@ -1,0 +1,67 @@
+Imports System.Reflection
+Imports System.Resources
+Imports Xunit
+
+Public Class ButtonTests
+
+    Private Shared ReadOnly Click As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+
+    ' A new button: its size, the flat borderless transparent look, and its normal picture stretched.
+    Private Shared Sub AssertNew(button As Button, size As Size, picture As String)
+        Assert.Equal(size, button.Size)
+        Assert.Equal(FlatStyle.Flat, button.FlatStyle)
+        Assert.Equal(0, button.FlatAppearance.BorderSize)
+        Assert.Equal(Color.Transparent, button.BackColor)
+        Assert.Equal(ImageLayout.Stretch, button.BackgroundImageLayout)
+        AssertShows(button, picture)
+    End Sub
+
+    ' Tells the pictures apart by a pixel of the part's own named resource.
+    Private Shared Sub AssertShows(button As Button, picture As String)
+        Dim resources As New ResourceManager(button.GetType().Namespace & ".Resources", button.GetType().Assembly)
+        Dim expected = CType(resources.GetObject(picture), Bitmap).GetPixel(0, 0)
+        Assert.Equal(expected.ToArgb(), CType(button.BackgroundImage, Bitmap).GetPixel(0, 0).ToArgb())
+    End Sub
+
+    ' Raises a pointer event through Control's protected On… method, as Windows Forms does.
+    Private Shared Sub Raise(button As Button, method As String, e As EventArgs, picture As String)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {e})
+        AssertShows(button, picture)
+    End Sub
+
+    <Fact>
+    Public Sub AboutButSwapsItsPictureWithThePointer()
+        Dim button As New about_but.about_but()
+        AssertNew(button, New Size(300, 68), "Button_about")
+        Raise(button, "OnMouseEnter", EventArgs.Empty, "Button_about2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_about")
+        Raise(button, "OnMouseDown", Click, "Button_about2")
+        Raise(button, "OnMouseUp", Click, "Button_about2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_about")
+    End Sub
+
+    <Fact>
+    Public Sub BackButSwapsItsPictureWithThePointer()
+        Dim button As New back_but.back_but()
+        AssertNew(button, New Size(300, 68), "Button_background")
+        Raise(button, "OnMouseEnter", EventArgs.Empty, "Button_background2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_background")
+        Raise(button, "OnMouseDown", Click, "Button_background2")
+        Raise(button, "OnMouseUp", Click, "Button_background2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_background")
+    End Sub
+
+    <Fact>
+    Public Sub BlueButtonSwapsItsPictureWithThePointer()
+        Dim button As New BlueButton.BlueButton()
+        AssertNew(button, New Size(72, 38), "BlueBut1")
+        Assert.Equal("Tahoma", button.Font.OriginalFontName)
+        Assert.Equal(10.0F, button.Font.SizeInPoints)
+        Raise(button, "OnMouseEnter", EventArgs.Empty, "BlueBut2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "BlueBut1")
+        Raise(button, "OnMouseHover", EventArgs.Empty, "BlueBut2")
+        Raise(button, "OnMouseDown", Click, "BlueBut3")
+        Raise(button, "OnMouseUp", Click, "BlueBut2")
+        Raise(button, "OnMouseLeave", EventArgs.Empty, "BlueBut1")
+    End Sub
+End Class
