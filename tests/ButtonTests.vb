@@ -29,26 +29,24 @@ Public Class ButtonTests
         AssertShows(button, picture)
     End Sub
 
+    ' about_but and back_but: enter, press and release show the second picture; leaving restores the first.
+    Private Shared Sub AssertSwapsTwoPictures(button As Button, normal As String, over As String)
+        AssertNew(button, New Size(300, 68), normal)
+        Raise(button, "OnMouseEnter", EventArgs.Empty, over)
+        Raise(button, "OnMouseLeave", EventArgs.Empty, normal)
+        Raise(button, "OnMouseDown", Click, over)
+        Raise(button, "OnMouseUp", Click, over)
+        Raise(button, "OnMouseLeave", EventArgs.Empty, normal)
+    End Sub
+
     <Fact>
     Public Sub AboutButSwapsItsPictureWithThePointer()
-        Dim button As New about_but.about_but()
-        AssertNew(button, New Size(300, 68), "Button_about")
-        Raise(button, "OnMouseEnter", EventArgs.Empty, "Button_about2")
-        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_about")
-        Raise(button, "OnMouseDown", Click, "Button_about2")
-        Raise(button, "OnMouseUp", Click, "Button_about2")
-        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_about")
+        AssertSwapsTwoPictures(New about_but.about_but(), "Button_about", "Button_about2")
     End Sub
 
     <Fact>
     Public Sub BackButSwapsItsPictureWithThePointer()
-        Dim button As New back_but.back_but()
-        AssertNew(button, New Size(300, 68), "Button_background")
-        Raise(button, "OnMouseEnter", EventArgs.Empty, "Button_background2")
-        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_background")
-        Raise(button, "OnMouseDown", Click, "Button_background2")
-        Raise(button, "OnMouseUp", Click, "Button_background2")
-        Raise(button, "OnMouseLeave", EventArgs.Empty, "Button_background")
+        AssertSwapsTwoPictures(New back_but.back_but(), "Button_background", "Button_background2")
     End Sub
 
     <Fact>
