@@ -13,16 +13,16 @@ Public Class about_but
         Me.FlatAppearance.MouseOverBackColor = Color.Transparent
         Me.FlatAppearance.BorderSize = 0
     End Sub
-    Private Sub name_but_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub about_but_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Me.BackgroundImage = My.Resources.Resources.Button_about2
     End Sub
-    Private Sub name_but_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
+    Private Sub about_but_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
         Me.BackgroundImage = My.Resources.Resources.Button_about2
     End Sub
-    Private Sub name_but_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
+    Private Sub about_but_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
         Me.BackgroundImage = My.Resources.Resources.Button_about
     End Sub
-    Private Sub name_but_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub about_but_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' Keeps the highlighted image after release, since the pointer is still over the button;
         ' only MouseLeave restores the normal image.
         Me.BackgroundImage = My.Resources.Resources.Button_about2

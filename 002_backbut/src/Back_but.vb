@@ -15,18 +15,18 @@ Public Class back_but
         Me.FlatAppearance.BorderSize = 0
     End Sub
 
-    Private Sub name_but_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub back_but_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Me.BackgroundImage = My.Resources.Button_background2
     End Sub
-    Private Sub name_but_MouseEnter(sender As Object, e As System.EventArgs) Handles Me.MouseEnter
+    Private Sub back_but_MouseEnter(sender As Object, e As System.EventArgs) Handles Me.MouseEnter
         Me.BackgroundImage = My.Resources.Button_background2
 
     End Sub
-    Private Sub name_but_MouseLeave(sender As Object, e As System.EventArgs) Handles Me.MouseLeave
+    Private Sub back_but_MouseLeave(sender As Object, e As System.EventArgs) Handles Me.MouseLeave
         Me.BackgroundImage = My.Resources.Button_background
     End Sub
 
-    Private Sub name_but_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub back_but_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' The pointer is still over the button after release, so the hover picture stays until
         ' MouseLeave restores the normal one.
         Me.BackgroundImage = My.Resources.Button_background2
