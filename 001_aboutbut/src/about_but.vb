@@ -1,7 +1,7 @@
 Public Class about_but
     Inherits Button
     Public Sub New()
-        Me.Size = New Point(300, 68)
+        Me.Size = New Size(300, 68)
         Me.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BackgroundImage = My.Resources.Resources.Button_about
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch

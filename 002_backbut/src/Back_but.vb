@@ -2,7 +2,7 @@ Public Class back_but
     Inherits Button
 
     Public Sub New()
-        Me.Size = New Point(300, 68)
+        Me.Size = New Size(300, 68)
         Me.FlatStyle = Windows.Forms.FlatStyle.Flat
         Me.BackgroundImage = My.Resources.Button_background
         Me.BackgroundImageLayout = ImageLayout.Stretch

@@ -9,7 +9,7 @@ Public Class BlueButton
 
     Sub New()
 
-        Me.Size = New Point(72, 38)
+        Me.Size = New Size(72, 38)
         Me.FlatStyle = Windows.Forms.FlatStyle.Flat
         Me.FlatAppearance.BorderSize = 0
         Me.FlatAppearance.BorderColor = Color.Gray
